@@ -1,0 +1,26 @@
+' The load handler disables the whole menu strip and shows the splash form as an MDI child, while
+' timer ticks count toward showing the login form.
+Public Class Bankingmnanagementsystem
+
+    Dim val As Integer = 0
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        MainMenuStrip.Enabled = False
+        My.Forms.frmsplash.MdiParent = Me
+
+        My.Forms.frmsplash.Show()
+
+    End Sub
+
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        val = val + 1
+        ' Resetting the count to zero restarts it, so the login form is shown again on every fifth
+        ' tick.
+        If val = 5 Then
+            My.Forms.frmlogin.Show()
+            val = 0
+        End If
+    End Sub
+End Class
