@@ -95,6 +95,7 @@ Partial Class Bankingmnanagementsystem
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 1000
         '
         'Bankingmnanagementsystem
