@@ -26,6 +26,7 @@ Public Class BankingTests
     Public Sub FifthTickShowsLogin()
         Dim main = MyProject.Forms.Bankingmnanagementsystem
         main.Show()
+        Assert.True(main.Timer1.Enabled)
         main.Timer1.Stop()
         For i = 1 To 4
             Tick(main.Timer1)
