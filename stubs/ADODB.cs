@@ -17,6 +17,10 @@ namespace ADODB
 
     public enum ConnectModeEnum { adModeUnknown = 0 }
 
+    public enum DataTypeEnum { adVarWChar = 202 }
+
+    public enum ParameterDirectionEnum { adParamInput = 1 }
+
     public class Connection
     {
         internal SqliteConnection Sqlite;
@@ -37,6 +41,39 @@ namespace ADODB
             Sqlite = new SqliteConnection("Data Source=" + path);
             Sqlite.Open();
         }
+
+        public void Close()
+        {
+            Sqlite.Close();
+        }
+    }
+
+    public class Parameter
+    {
+        public object Value { get; set; }
+    }
+
+    public class Parameters : System.Collections.Generic.List<Parameter>
+    {
+        public void Append(object parameter)
+        {
+            Add((Parameter)parameter);
+        }
+    }
+
+    // A query with ? placeholders, filled in order from Parameters.
+    public class Command
+    {
+        public Connection ActiveConnection { get; set; }
+
+        public string CommandText { get; set; }
+
+        public Parameters Parameters { get; } = new Parameters();
+
+        public Parameter CreateParameter(string name, DataTypeEnum type, ParameterDirectionEnum direction, int size, object value)
+        {
+            return new Parameter { Value = value };
+        }
     }
 
     public class Field
@@ -54,7 +91,12 @@ namespace ADODB
 
         public void Open(object source, object activeConnection, CursorTypeEnum cursorType, LockTypeEnum lockType, int options)
         {
-            var command = new SqliteCommand((string)source, ((Connection)activeConnection).Sqlite);
+            var adoCommand = source as Command;
+            var command = adoCommand == null ? new SqliteCommand((string)source, ((Connection)activeConnection).Sqlite)
+                : new SqliteCommand(adoCommand.CommandText, adoCommand.ActiveConnection.Sqlite);
+            if (adoCommand != null)
+                foreach (Parameter parameter in adoCommand.Parameters)
+                    command.Parameters.Add(new SqliteParameter { Value = parameter.Value });
             reader = command.ExecuteReader();
             MoveNext();
         }

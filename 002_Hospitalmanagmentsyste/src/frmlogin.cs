@@ -21,7 +21,7 @@ namespace Hospital_managment_syste
 
         private void frmlogin_Disposed(object sender, global::System.EventArgs e)
         {
-            Close();
+            cn.Close();
         }
 
         private void frmlogin_Load(object sender, global::System.EventArgs e)
@@ -38,7 +38,7 @@ namespace Hospital_managment_syste
         private void Button1_Click(object sender, global::System.EventArgs e)
         {
             bool found;
-            string sql = "select * from login";
+            string sql = "select * from login where username = ?";
             found = false;
             if (Operators.CompareString(Strings.Trim(TextBox2.Text), "", false) == 0 | Operators.CompareString(Strings.Trim(TextBox1.Text), "", false) == 0 & Operators.CompareString(Strings.Trim(TextBox1.Text), "", false) == 0)
             {
@@ -47,10 +47,12 @@ namespace Hospital_managment_syste
             }
             else
             {
-                rs.Open(sql, cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified, -1);
+                var cmd = new ADODB.Command { ActiveConnection = cn, CommandText = sql };
+                cmd.Parameters.Append(cmd.CreateParameter("username", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, TextBox1.Text));
+                rs.Open(cmd, global::System.Type.Missing, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified, -1);
                 while (!rs.EOF)
                 {
-                    if (Conversions.ToBoolean(Operators.AndObject(Operators.CompareObjectEqual(TextBox1.Text, rs.Fields[0].Value, false), Operators.CompareObjectEqual(TextBox2.Text, rs.Fields[1].Value, false))))
+                    if (Conversions.ToBoolean(Operators.AndObject(Operators.CompareObjectEqual(TextBox1.Text, rs.Fields[0].Value, false), PasswordMatches(TextBox2.Text, rs.Fields[1].Value))))
                     {
                         found = true;
                         break;
@@ -67,6 +69,16 @@ namespace Hospital_managment_syste
                 {
                     Interaction.MsgBox("Login failed", MsgBoxStyle.OkOnly, null);
                 }
+            }
+        }
+
+        // The password column holds "salt:hash", both base64: the hash is PBKDF2-SHA256 of the password.
+        private static bool PasswordMatches(string password, object stored)
+        {
+            string[] parts = Conversions.ToString(stored).Split(':');
+            using (var pbkdf2 = new global::System.Security.Cryptography.Rfc2898DeriveBytes(password, global::System.Convert.FromBase64String(parts[0]), 100000, global::System.Security.Cryptography.HashAlgorithmName.SHA256))
+            {
+                return global::System.Convert.ToBase64String(pbkdf2.GetBytes(32)) == parts[1];
             }
         }
 

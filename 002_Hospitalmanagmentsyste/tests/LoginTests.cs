@@ -69,6 +69,18 @@ namespace Hospital.Tests
         }
 
         [Fact]
+        public void ShippedPasswordIsNotStoredAsTyped()
+        {
+            var cn = new ADODB.Connection();
+            cn.Open("Data Source=db1.mdb", "", "", -1);
+            var rs = new ADODB.Recordset();
+            rs.Open("select password from login where username = 'admin'", cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified, -1);
+            Assert.NotEqual("admin", rs.Fields[0].Value);
+            rs.Close();
+            cn.Close();
+        }
+
+        [Fact]
         public void WrongPasswordFails()
         {
             var login = SignIn("admin", "wrong", out string message);
