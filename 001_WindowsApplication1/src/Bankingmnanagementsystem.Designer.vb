@@ -22,11 +22,11 @@ Partial Class Bankingmnanagementsystem
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Bankingmnanagementsystem))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.TyrrtrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RtrrtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -36,19 +36,19 @@ Partial Class Bankingmnanagementsystem
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TyrrtrToolStripMenuItem, Me.RtrrtToolStripMenuItem, Me.RtToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.ViewToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(659, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'TyrrtrToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.TyrrtrToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem})
-        Me.TyrrtrToolStripMenuItem.Name = "TyrrtrToolStripMenuItem"
-        Me.TyrrtrToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
-        Me.TyrrtrToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'NewToolStripMenuItem
         '
@@ -62,18 +62,18 @@ Partial Class Bankingmnanagementsystem
         Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(98, 22)
         Me.OpenToolStripMenuItem.Text = "open"
         '
-        'RtrrtToolStripMenuItem
+        'EditToolStripMenuItem
         '
-        Me.RtrrtToolStripMenuItem.Name = "RtrrtToolStripMenuItem"
-        Me.RtrrtToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.RtrrtToolStripMenuItem.Text = "Edit"
+        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.EditToolStripMenuItem.Text = "Edit"
         '
-        'RtToolStripMenuItem
+        'ViewToolStripMenuItem
         '
-        Me.RtToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem1, Me.OpenToolStripMenuItem1, Me.SaveToolStripMenuItem})
-        Me.RtToolStripMenuItem.Name = "RtToolStripMenuItem"
-        Me.RtToolStripMenuItem.Size = New System.Drawing.Size(41, 20)
-        Me.RtToolStripMenuItem.Text = "View"
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem1, Me.OpenToolStripMenuItem1, Me.SaveToolStripMenuItem})
+        Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
+        Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(41, 20)
+        Me.ViewToolStripMenuItem.Text = "View"
         '
         'NewToolStripMenuItem1
         '
@@ -120,9 +120,9 @@ Partial Class Bankingmnanagementsystem
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents TyrrtrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RtrrtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

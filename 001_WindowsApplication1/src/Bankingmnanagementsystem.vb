@@ -2,9 +2,9 @@
 ' timer ticks count toward showing the login form.
 Public Class Bankingmnanagementsystem
 
-    Dim val As Integer = 0
+    Dim ticks As Integer = 0
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Bankingmnanagementsystem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MainMenuStrip.Enabled = False
         My.Forms.frmsplash.MdiParent = Me
@@ -15,12 +15,12 @@ Public Class Bankingmnanagementsystem
 
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        val = val + 1
+        ticks = ticks + 1
         ' Resetting the count to zero restarts it, so the login form is shown again on every fifth
         ' tick.
-        If val = 5 Then
+        If ticks = 5 Then
             My.Forms.frmlogin.Show()
-            val = 0
+            ticks = 0
         End If
     End Sub
 End Class
