@@ -37,10 +37,9 @@ namespace Hospital_managment_syste
 
         private void Button1_Click(object sender, global::System.EventArgs e)
         {
-            bool found;
+            bool found = false;
             string sql = "select * from login where username = ?";
-            found = false;
-            if (Operators.CompareString(Strings.Trim(TextBox2.Text), "", false) == 0 | Operators.CompareString(Strings.Trim(TextBox1.Text), "", false) == 0 & Operators.CompareString(Strings.Trim(TextBox1.Text), "", false) == 0)
+            if (Strings.Trim(TextBox2.Text) == "" || Strings.Trim(TextBox1.Text) == "")
             {
                 Interaction.MsgBox("enter user name and password", MsgBoxStyle.OkOnly, null);
                 TextBox1.Select();
@@ -52,7 +51,7 @@ namespace Hospital_managment_syste
                 rs.Open(cmd, global::System.Type.Missing, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified, -1);
                 while (!rs.EOF)
                 {
-                    if (Conversions.ToBoolean(Operators.AndObject(Operators.CompareObjectEqual(TextBox1.Text, rs.Fields[0].Value, false), PasswordMatches(TextBox2.Text, rs.Fields[1].Value))))
+                    if (TextBox1.Text == Conversions.ToString(rs.Fields[0].Value) && PasswordMatches(TextBox2.Text, rs.Fields[1].Value))
                     {
                         found = true;
                         break;
